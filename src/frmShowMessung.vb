@@ -51,6 +51,11 @@ Public Class frmShowMessung
                 lblNennC.Text = .NennKapazität & " mAh"
                 lblNennWh.Text = .NennEnergie & " Wh"
 
+                ' pd_PrintPage prints the rated values from clsMessFile.
+                clsMessFile.NennKapazität = .NennKapazität
+                clsMessFile.NennEnergie = .NennEnergie
+                clsMessFile.NennSpannung = .NennSpannung
+
                 Import_Chart(.sSerie1, .sSerie2, .sSerieCapacity, .sSerieCPU)
 
                 ' This tests the energy percentage, because Restkapizität was overwritten above.
