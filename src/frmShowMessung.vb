@@ -9,8 +9,8 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Public Class frmShowMessung
 
     ''' <summary>
-    ''' This holds the series strings and sample count rebuilt from the loaded file, in the shape
-    ''' Write_XML serialises.
+    ''' This holds the series strings and sample count rebuilt from the loaded file, and its rated
+    ''' values, in the shape Write_XML serialises.
     ''' </summary>
     Private clsMessFile As New clsXML
     Private Series1 As New Series
@@ -24,53 +24,53 @@ Public Class frmShowMessung
 
             Dim sd As New clsXML
 
-            Dim fs As New FileStream(Pfad, FileMode.Open)
-            Dim serializer As New XmlSerializer(GetType(clsXML))
-            sd = serializer.Deserialize(fs)
+            Using fs As New FileStream(Pfad, FileMode.Open)
+                Dim serializer As New XmlSerializer(GetType(clsXML))
+                sd = serializer.Deserialize(fs)
 
-            With sd
+                With sd
 
-                ' The print header reuses this text as the system ID.
-                Me.Text = .Datum
-                lblStartStand.Text = .StartProzent & "%"
+                    ' The print header reuses this text as the system ID.
+                    Me.Text = .Datum
+                    lblStartStand.Text = .StartProzent & "%"
 
-                lblLaufzeit.Text = GetTimeInterval(.Sekunden)
+                    lblLaufzeit.Text = GetTimeInterval(.Sekunden)
 
-                ' A ratio of 4400 mAh measured to 5000 mAh rated gives 88. Assigning to Integer
-                ' rounds the result. A zero rated capacity throws, and the message box below
-                ' reports it.
-                Dim Restkapizität As Integer = ((.GesKap * 100) / .NennKapazität)
-                lblIstMAh.Text = Int(.GesKap) & " mAh (" & Restkapizität & "%)"
+                    ' A ratio of 4400 mAh measured to 5000 mAh rated gives 88. Assigning to Integer
+                    ' rounds the result. A zero rated capacity throws, and the message box below
+                    ' reports it.
+                    Dim Restkapizität As Integer = ((.GesKap * 100) / .NennKapazität)
+                    lblIstMAh.Text = Int(.GesKap) & " mAh (" & Restkapizität & "%)"
 
-                ' GesEnrg is divided by 1000 to match NennEnergie in Wh, e.g. 45000 / 1000 = 45
-                ' Wh, which is 90% of a rated 50 Wh.
-                Dim dGesEnrg As Double = .GesEnrg / 1000
-                Restkapizität = ((dGesEnrg * 100) / .NennEnergie)
-                lblIstWh.Text = FormatNumber(dGesEnrg, 1) & " Wh (" & Restkapizität & "%)"
+                    ' GesEnrg is divided by 1000 to match NennEnergie in Wh, e.g. 45000 / 1000 = 45
+                    ' Wh, which is 90% of a rated 50 Wh.
+                    Dim dGesEnrg As Double = .GesEnrg / 1000
+                    Restkapizität = ((dGesEnrg * 100) / .NennEnergie)
+                    lblIstWh.Text = FormatNumber(dGesEnrg, 1) & " Wh (" & Restkapizität & "%)"
 
-                lblNennC.Text = .NennKapazität & " mAh"
-                lblNennWh.Text = .NennEnergie & " Wh"
+                    lblNennC.Text = .NennKapazität & " mAh"
+                    lblNennWh.Text = .NennEnergie & " Wh"
 
-                ' pd_PrintPage prints the rated values from clsMessFile.
-                clsMessFile.NennKapazität = .NennKapazität
-                clsMessFile.NennEnergie = .NennEnergie
-                clsMessFile.NennSpannung = .NennSpannung
+                    ' pd_PrintPage prints the rated values from clsMessFile.
+                    clsMessFile.NennKapazität = .NennKapazität
+                    clsMessFile.NennEnergie = .NennEnergie
+                    clsMessFile.NennSpannung = .NennSpannung
 
-                Import_Chart(.sSerie1, .sSerie2, .sSerieCapacity, .sSerieCPU)
+                    Import_Chart(.sSerie1, .sSerie2, .sSerieCapacity, .sSerieCPU)
 
-                ' This tests the energy percentage, because Restkapizität was overwritten above.
-                ' Below 70 and above 110 both rate "Schlecht".
-                Select Case Restkapizität
-                    Case 70 To 89
-                        lblTendenz.Text = "Gut"
-                    Case 90 To 110
-                        lblTendenz.Text = "Sehr Gut"
-                    Case Else
-                        lblTendenz.Text = "Schlecht"
-                End Select
-            End With
+                    ' This tests the energy percentage, because Restkapizität was overwritten above.
+                    ' Below 70 and above 110 both rate "Schlecht".
+                    Select Case Restkapizität
+                        Case 70 To 89
+                            lblTendenz.Text = "Gut"
+                        Case 90 To 110
+                            lblTendenz.Text = "Sehr Gut"
+                        Case Else
+                            lblTendenz.Text = "Schlecht"
+                    End Select
+                End With
 
-            fs.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
@@ -199,8 +199,8 @@ Public Class frmShowMessung
             Dim IntCount As Long = 0
 
             ' Each stored series ends with ';', and this drops it so Split yields no empty last
-            ' item. An empty series string throws here, and the catch below leaves the chart
-            ' partly or wholly unfilled with no message.
+            ' item. An empty series string throws here, and the catch below reports it, leaving the
+            ' chart partly or wholly unfilled.
             arrSerie1 = arrSerie1.Substring(0, arrSerie1.Length - 1)
             arrSerie2 = arrSerie2.Substring(0, arrSerie2.Length - 1)
             arrCapazity = arrCapazity.Substring(0, arrCapazity.Length - 1)
@@ -272,9 +272,8 @@ Public Class frmShowMessung
 
         Catch ex As Exception
 
-            ' Errors during import are swallowed here. Import_Chart_from_File shows its own
-            ' message only for errors outside this method.
             Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -512,6 +511,12 @@ Public Class frmShowMessung
             'Besitzer Vewaltung
             DrawLinePoint_Vert(ev, Color.Black, 1, 150, 45, 900)
             ev.Graphics.DrawString(Bemerkunesxt, Kopf, Brushes.Black, 915, 53)
+
+            NormalFont.Dispose()
+            Bold.Dispose()
+            TabellenFont.Dispose()
+            Kopf.Dispose()
+            Info.Dispose()
         Catch ex As Exception
         End Try
 
@@ -527,6 +532,7 @@ Public Class frmShowMessung
         Dim point1 As New Point(Position_Von_Links, Position_Von_Oben)
         Dim point2 As New Point(Länge, Position_Von_Oben)
         e.Graphics.DrawLine(p1, point1, point2)
+        p1.Dispose()
 
     End Sub
 
@@ -540,6 +546,7 @@ Public Class frmShowMessung
         Dim point1 As New Point(Position_Von_Links, Position_Von_Oben)
         Dim point2 As New Point(Position_Von_Links, Höhe)
         e.Graphics.DrawLine(p1, point1, point2)
+        p1.Dispose()
 
     End Sub
 

@@ -62,4 +62,32 @@ Public Class frmShowMessungTests
             IO.File.Delete(Pfad)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Fehler_beim_Laden_wird_gemeldet_und_gibt_die_Datei_frei()
+        Dim xml = XDocument.Load("Messung.ALxml")
+        xml.Root.Element("NennKapazität").Value = "0"
+        Dim Pfad = IO.Path.GetTempFileName()
+        xml.Save(Pfad)
+        ' Closes the form's message box, which would otherwise wait for a click.
+        Dim Meldungen As New List(Of String)
+        Dim Uhr As New Timer With {.Interval = 200}
+        AddHandler Uhr.Tick, Sub()
+                                 For Each Meldung In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot frmShowMessung).ToList()
+                                     Meldungen.Add(Meldung.Text)
+                                     Meldung.Close()
+                                 Next
+                             End Sub
+        Uhr.Start()
+        Try
+            Using frm = Öffne(Pfad)
+                Assert.Single(Meldungen)
+                ' The file may be written again while the window stays open.
+                IO.File.WriteAllText(Pfad, "")
+            End Using
+        Finally
+            Uhr.Dispose()
+            IO.File.Delete(Pfad)
+        End Try
+    End Sub
 End Class
