@@ -12,6 +12,17 @@ Public Class frmShowMessungTests
         Return frm
     End Function
 
+    ''' <summary>
+    ''' A temporary copy of the sample with one element changed.
+    ''' </summary>
+    Private Shared Function Abgewandelt(ByVal Element As String, ByVal Wert As String) As String
+        Dim xml = XDocument.Load("Messung.ALxml")
+        xml.Root.Element(Element).Value = Wert
+        Dim Pfad = IO.Path.GetTempFileName()
+        xml.Save(Pfad)
+        Return Pfad
+    End Function
+
     Private Shared Function Feld(ByVal frm As Form, ByVal Name As String) As String
         Return frm.Controls.Find(Name, True)(0).Text
     End Function
@@ -50,10 +61,7 @@ Public Class frmShowMessungTests
     <InlineData(55500, "Schlecht")>
     Public Sub Bewertung_folgt_dem_Energieanteil(ByVal GesEnrg As Double, ByVal Bewertung As String)
         ' 90 %, 70 % and 111 % of the sample's rated 50 Wh.
-        Dim xml = XDocument.Load("Messung.ALxml")
-        xml.Root.Element("GesEnrg").Value = GesEnrg.ToString(Globalization.CultureInfo.InvariantCulture)
-        Dim Pfad = IO.Path.GetTempFileName()
-        xml.Save(Pfad)
+        Dim Pfad = Abgewandelt("GesEnrg", GesEnrg.ToString(Globalization.CultureInfo.InvariantCulture))
         Try
             Using frm = Öffne(Pfad)
                 Assert.Equal(Bewertung, Feld(frm, "lblTendenz"))
@@ -65,23 +73,20 @@ Public Class frmShowMessungTests
 
     <Fact>
     Public Sub Fehler_beim_Laden_wird_gemeldet_und_gibt_die_Datei_frei()
-        Dim xml = XDocument.Load("Messung.ALxml")
-        xml.Root.Element("NennKapazität").Value = "0"
-        Dim Pfad = IO.Path.GetTempFileName()
-        xml.Save(Pfad)
+        Dim Pfad = Abgewandelt("NennKapazität", "0")
         ' Closes the form's message box, which would otherwise wait for a click.
-        Dim Meldungen As New List(Of String)
+        Dim Meldungen As Integer = 0
         Dim Uhr As New Timer With {.Interval = 200}
         AddHandler Uhr.Tick, Sub()
                                  For Each Meldung In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot frmShowMessung).ToList()
-                                     Meldungen.Add(Meldung.Text)
+                                     Meldungen += 1
                                      Meldung.Close()
                                  Next
                              End Sub
         Uhr.Start()
         Try
             Using frm = Öffne(Pfad)
-                Assert.Single(Meldungen)
+                Assert.Equal(1, Meldungen)
                 ' The file may be written again while the window stays open.
                 IO.File.WriteAllText(Pfad, "")
             End Using
