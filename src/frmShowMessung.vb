@@ -39,14 +39,14 @@ Public Class frmShowMessung
                     ' A ratio of 4400 mAh measured to 5000 mAh rated gives 88. Assigning to Integer
                     ' rounds the result. A zero rated capacity throws, and the message box below
                     ' reports it.
-                    Dim Restkapizität As Integer = ((.GesKap * 100) / .NennKapazität)
-                    lblIstMAh.Text = Int(.GesKap) & " mAh (" & Restkapizität & "%)"
+                    Dim Restkapazität As Integer = ((.GesKap * 100) / .NennKapazität)
+                    lblIstMAh.Text = Int(.GesKap) & " mAh (" & Restkapazität & "%)"
 
                     ' GesEnrg is divided by 1000 to match NennEnergie in Wh, e.g. 45000 / 1000 = 45
                     ' Wh, which is 90% of a rated 50 Wh.
                     Dim dGesEnrg As Double = .GesEnrg / 1000
-                    Restkapizität = ((dGesEnrg * 100) / .NennEnergie)
-                    lblIstWh.Text = FormatNumber(dGesEnrg, 1) & " Wh (" & Restkapizität & "%)"
+                    Restkapazität = ((dGesEnrg * 100) / .NennEnergie)
+                    lblIstWh.Text = FormatNumber(dGesEnrg, 1) & " Wh (" & Restkapazität & "%)"
 
                     lblNennC.Text = .NennKapazität & " mAh"
                     lblNennWh.Text = .NennEnergie & " Wh"
@@ -58,9 +58,9 @@ Public Class frmShowMessung
 
                     Import_Chart(.sSerie1, .sSerie2, .sSerieCapacity, .sSerieCPU)
 
-                    ' This tests the energy percentage, because Restkapizität was overwritten above.
+                    ' This tests the energy percentage, because Restkapazität was overwritten above.
                     ' Below 70 and above 110 both rate "Schlecht".
-                    Select Case Restkapizität
+                    Select Case Restkapazität
                         Case 70 To 89
                             lblTendenz.Text = "Gut"
                         Case 90 To 110
@@ -399,7 +399,7 @@ Public Class frmShowMessung
             cutSpannungWert = ""
 
 
-            Dim Bemerkunesxt As String = "batterie-service.example" & vbCrLf &
+            Dim Bemerkungstext As String = "batterie-service.example" & vbCrLf &
                                          "Musterstraße 1" & vbCrLf &
                                          "D-12345 Musterstadt"
 
@@ -510,7 +510,7 @@ Public Class frmShowMessung
 
             'Besitzer Vewaltung
             DrawLinePoint_Vert(ev, Color.Black, 1, 150, 45, 900)
-            ev.Graphics.DrawString(Bemerkunesxt, Kopf, Brushes.Black, 915, 53)
+            ev.Graphics.DrawString(Bemerkungstext, Kopf, Brushes.Black, 915, 53)
 
             NormalFont.Dispose()
             Bold.Dispose()
