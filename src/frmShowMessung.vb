@@ -22,7 +22,7 @@ Public Class frmShowMessung
 
         Try
 
-            Dim sd As New clsXML
+            Dim sd As clsXML
 
             Using fs As New FileStream(Pfad, FileMode.Open)
                 Dim serializer As New XmlSerializer(GetType(clsXML))
@@ -211,7 +211,7 @@ Public Class frmShowMessung
 
             For IntCount = 0 To aryTxtVolt.Length - 1 Step 1
 
-                StrValue = aryTxtVolt(IntCount).ToString
+                StrValue = aryTxtVolt(IntCount)
                 ' Points.Add with a Double array adds Y values only; X is the point's position.
                 ' The text is converted with the current culture, so a decimal separator from
                 ' another culture reads differently or throws.
@@ -234,7 +234,7 @@ Public Class frmShowMessung
 
             For IntCount = 0 To aryCapazity.Length - 1 Step 1
 
-                StrValue = aryCapazity(IntCount).ToString
+                StrValue = aryCapazity(IntCount)
                 SeriesCapacity.Points.Add(New Double() {StrValue, IntCount})
                 clsMessFile.sSerieCapacity = clsMessFile.sSerieCapacity & StrValue & ";"
             Next
@@ -248,7 +248,7 @@ Public Class frmShowMessung
 
             For IntCount = 0 To aryStrom.Length - 1 Step 1
 
-                StrValue = aryStrom(IntCount).ToString
+                StrValue = aryStrom(IntCount)
                 Series2.Points.Add(New Double() {StrValue, IntCount})
                 clsMessFile.sSerie2 = clsMessFile.sSerie2 & StrValue & ";"
             Next
@@ -261,7 +261,7 @@ Public Class frmShowMessung
 
             For IntCount = 0 To aryCPU.Length - 1 Step 1
 
-                StrValue = aryCPU(IntCount).ToString
+                StrValue = aryCPU(IntCount)
                 SeriesCPU.Points.Add(New Double() {StrValue, IntCount})
                 clsMessFile.sSerieCPU = clsMessFile.sSerieCPU & StrValue & ";"
             Next
@@ -281,8 +281,6 @@ Public Class frmShowMessung
 
         ' Tag carries the file path and is set by whoever opens this form.
         lblPfad.Text = Me.Tag
-
-        Dim SyleliaBlau = System.Drawing.ColorTranslator.FromHtml("#2371C4")
 
         Me.BackgroundImage = CreateBitmap(Color.White)
         Me.BackgroundImageLayout = ImageLayout.Stretch
