@@ -398,8 +398,8 @@ Public Class frmShowMessung
 
 
             Dim Bemerkungstext As String = "batterie-service.example" & vbCrLf &
-                                         "Musterstraße 1" & vbCrLf &
-                                         "D-12345 Musterstadt"
+                                           "Musterstraße 1" & vbCrLf &
+                                           "D-12345 Musterstadt"
 
             Dim NormalFont As Font = New Font("Arial", 10)
             Dim Bold As Font = New Font("Arial", 10, FontStyle.Bold)
